@@ -42,6 +42,7 @@ Public Class ApiTests
     Public Sub LoginGivesTheTokenOnlyForTheTestUser()
         Assert.Equal("{""token"":""testtoken""}", Body("POST", "Login", "{""username"":""testuser"",""password"":""<password>""}"))
         Assert.Equal("null", Body("POST", "Login", "{""username"":""testuser"",""password"":""wrong""}"))
+        Assert.Equal("null", Body("POST", "Login"))
     End Sub
 
     <Fact>
@@ -57,6 +58,7 @@ Public Class ApiTests
         Assert.Equal(2, points.Count)
         Assert.Equal("0817", CStr(points(0)("loadingPoint")))
         Assert.Equal("[""Load1"",""Load2""]", Body("GET", "LoadingPoint"))
+        Assert.Equal(2, Newtonsoft.Json.Linq.JArray.Parse(Body("POST", "LoadingPoint")).Count)
     End Sub
 
     <Fact>
@@ -71,6 +73,8 @@ Public Class ApiTests
     <Fact>
     Public Sub DeliveryChangeTriggerCountsTheDeliveryNumber()
         Assert.Equal("5", Body("POST", "deliveryChangeTrigger", "{""deliveryNr"":""12345""}"))
+        Assert.Equal("0", Body("POST", "deliveryChangeTrigger"))
+        Assert.Equal("0", Body("POST", "deliveryChangeTrigger", "{}"))
         Assert.Equal("[""Change1"",""Change2""]", Body("GET", "deliveryChangeTrigger"))
     End Sub
 

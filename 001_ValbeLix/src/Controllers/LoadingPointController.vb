@@ -22,7 +22,7 @@ Namespace Controllers
             PostValue = {New cResponseLoadingPoint, New cResponseLoadingPoint}
 
             ' The request's reciptID is sent back as the first entry's loadingPoint.
-            PostValue.First().loadingPoint = value.reciptID
+            PostValue.First().loadingPoint = value?.reciptID
 
         End Function
 

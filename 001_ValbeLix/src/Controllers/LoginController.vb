@@ -19,7 +19,7 @@ Namespace Controllers
             ' Any credentials other than the fixed pair get Nothing as the reply.
             PostValue = Nothing
             ' And is not short-circuiting, so both comparisons always run.
-            If value.username = "testuser" And value.password = "<password>" Then
+            If value?.username = "testuser" And value?.password = "<password>" Then
                 ' This flag lives in a module, so every request and thread shares it.
                 Anmeldungok = True
                 PostValue = New cAnmeldungok(token)

@@ -19,8 +19,9 @@ Namespace Controllers
 
         ' POST api/<controller>
         Public Function PostValue(<FromBody()> value As cRequestdeliveryChangeTrigger) As Object
-            ' The reply is the number of characters in deliveryNr. For example, "12345" gives 5.
-            PostValue = value.deliveryNr.Length
+            ' The reply is the number of characters in deliveryNr. For example, "12345" gives 5, and
+            ' a post without a body or without deliveryNr gives 0.
+            PostValue = Len(value?.deliveryNr)
 
 
         End Function

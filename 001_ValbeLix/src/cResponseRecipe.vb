@@ -4,7 +4,6 @@ Public Class cResponseRecipe
     ''' loadingPlace and "SILO" becomes loadingPoint.
     ''' </summary>
     Public Sub New(_Id As String, _def As Boolean, _matid As String, _recdesc As String, _matdesc As String, _loadplac As String, _loadingpoint As String)
-        MyBase.New()
         recipeID = _Id
         recipeDefault = _def
         materialID = _matid
